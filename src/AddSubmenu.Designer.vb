@@ -22,30 +22,30 @@ Partial Class AddSubmenu
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Label4 = New System.Windows.Forms.Label()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.lblRequired = New System.Windows.Forms.Label()
+        Me.lblTitle = New System.Windows.Forms.Label()
         Me.txtName = New System.Windows.Forms.TextBox()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnCancel = New System.Windows.Forms.Button()
+        Me.btnCreate = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'Label4
+        'lblRequired
         '
-        Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(12, 55)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(62, 13)
-        Me.Label4.TabIndex = 14
-        Me.Label4.Text = "★ Required"
+        Me.lblRequired.AutoSize = True
+        Me.lblRequired.Location = New System.Drawing.Point(12, 55)
+        Me.lblRequired.Name = "lblRequired"
+        Me.lblRequired.Size = New System.Drawing.Size(62, 13)
+        Me.lblRequired.TabIndex = 14
+        Me.lblRequired.Text = "★ Required"
         '
-        'Label1
+        'lblTitle
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(12, 8)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(42, 13)
-        Me.Label1.TabIndex = 7
-        Me.Label1.Text = "★ Title:"
+        Me.lblTitle.AutoSize = True
+        Me.lblTitle.Location = New System.Drawing.Point(12, 8)
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Size = New System.Drawing.Size(42, 13)
+        Me.lblTitle.TabIndex = 7
+        Me.lblTitle.Text = "★ Title:"
         '
         'txtName
         '
@@ -55,37 +55,37 @@ Partial Class AddSubmenu
         Me.txtName.Size = New System.Drawing.Size(329, 20)
         Me.txtName.TabIndex = 8
         '
-        'Button2
+        'btnCancel
         '
-        Me.Button2.Image = My.Resources.Resources.Close_16xLG
-        Me.Button2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button2.Location = New System.Drawing.Point(269, 50)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(81, 23)
-        Me.Button2.TabIndex = 15
-        Me.Button2.Text = "Cancel"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnCancel.Image = My.Resources.Resources.Close_16xLG
+        Me.btnCancel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnCancel.Location = New System.Drawing.Point(269, 50)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(81, 23)
+        Me.btnCancel.TabIndex = 15
+        Me.btnCancel.Text = "Cancel"
+        Me.btnCancel.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnCreate
         '
-        Me.Button1.Image = My.Resources.Resources.WorkItem_16xLG
-        Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button1.Location = New System.Drawing.Point(182, 50)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(81, 23)
-        Me.Button1.TabIndex = 12
-        Me.Button1.Text = "Create"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnCreate.Image = My.Resources.Resources.WorkItem_16xLG
+        Me.btnCreate.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnCreate.Location = New System.Drawing.Point(182, 50)
+        Me.btnCreate.Name = "btnCreate"
+        Me.btnCreate.Size = New System.Drawing.Size(81, 23)
+        Me.btnCreate.TabIndex = 12
+        Me.btnCreate.Text = "Create"
+        Me.btnCreate.UseVisualStyleBackColor = True
         '
         'AddSubmenu
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(356, 83)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.lblRequired)
+        Me.Controls.Add(Me.btnCreate)
+        Me.Controls.Add(Me.lblTitle)
         Me.Controls.Add(Me.txtName)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
@@ -99,9 +99,9 @@ Partial Class AddSubmenu
 
     End Sub
 
-    Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblRequired As System.Windows.Forms.Label
+    Friend WithEvents btnCreate As System.Windows.Forms.Button
+    Friend WithEvents lblTitle As System.Windows.Forms.Label
     Friend WithEvents txtName As System.Windows.Forms.TextBox
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
 End Class

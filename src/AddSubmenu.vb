@@ -4,7 +4,7 @@ Public Class AddSubmenu
     ''' An empty title does nothing and leaves the dialog open; otherwise a title such as Stats
     ''' becomes "&lt;Stats", a line break and "&gt;", appended to the main window's variable box.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btnCreate_Click(sender As Object, e As EventArgs) Handles btnCreate.Click
         If Not txtName.Text = "" Then
             Dim newCategory = "<" & txtName.Text & vbNewLine & ">"
             ' An empty box has zero lines, so the first entry gets no leading line break.
@@ -34,7 +34,7 @@ Public Class AddSubmenu
         txtName.Text = Nothing
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         Me.Close()
     End Sub
 End Class

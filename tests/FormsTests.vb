@@ -8,8 +8,8 @@ Public Class FormsTests
         Dim typeAndCreate As EventHandler = Sub()
                                                 If Not dialog.Visible Then Return
                                                 dialog.txtName.Text = title
-                                                dialog.Button1.PerformClick()
-                                                If dialog.Visible Then dialog.Button2.PerformClick()
+                                                dialog.btnCreate.PerformClick()
+                                                If dialog.Visible Then dialog.btnCancel.PerformClick()
                                             End Sub
         AddHandler dialog.VisibleChanged, typeAndCreate
         MyProject.Forms.Form1.btnSubmenu.PerformClick()
@@ -34,7 +34,7 @@ Public Class FormsTests
         MyProject.Forms.Form1.txtVariables.Text = "money = 1000"
         Dim dialog = MyProject.Forms.AddSubmenu
         dialog.Show()
-        dialog.Button1.PerformClick()
+        dialog.btnCreate.PerformClick()
         Assert.True(dialog.Visible)
         Assert.Equal("money = 1000", MyProject.Forms.Form1.txtVariables.Text)
         dialog.Close()
